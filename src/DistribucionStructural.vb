@@ -203,3 +203,63 @@ End Class
         End Set
     End Property
 End Class
+<Serializable()> Public Class Motivo
+    Private _IdMotivo As Long
+    Public Property IdMotivo() As Long
+        Get
+            Return (_IdMotivo)
+        End Get
+        Set(ByVal value As Long)
+            _IdMotivo = value
+        End Set
+    End Property
+    Private _Descripcion As String
+    Public Property Descripcion() As String
+        Get
+            Return (_Descripcion)
+        End Get
+        Set(ByVal value As String)
+            _Descripcion = value
+        End Set
+    End Property
+End Class
+<Serializable()> Public Class VendedorDistribucion
+    Private _IdVendedor As String
+    Public Property IdVendedor() As String
+        Get
+            Return (_IdVendedor)
+        End Get
+        Set(ByVal value As String)
+            _IdVendedor = value
+        End Set
+    End Property
+    Private _nombre As String
+    Public Property nombre() As String
+        Get
+            Return (_nombre)
+        End Get
+        Set(ByVal value As String)
+            _nombre = value
+        End Set
+    End Property
+End Class
+<Serializable()> Public Class Transportista
+    Private _IdTransportista As String
+    Public Property IdTransportista() As String
+        Get
+            Return (_IdTransportista)
+        End Get
+        Set(ByVal value As String)
+            _IdTransportista = value
+        End Set
+    End Property
+    Private _nombre As String
+    Public Property nombre() As String
+        Get
+            Return (_nombre)
+        End Get
+        Set(ByVal value As String)
+            _nombre = value
+        End Set
+    End Property
+End Class

@@ -52,3 +52,11 @@
         End Set
     End Property
 End Class
+<Serializable()> Public Class DetFacturaLocal
+    Public Property IdDetFactura As Long
+    Public Property IdFactura As Long
+    Public Property IdProducto As String
+    Public Property Cantidad As Decimal
+    Public Property Precio As Decimal
+    Public Property SubTotal As Decimal
+End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Binary serialization needs every field in the object graph to be serializable, including each
-''' DetOrderMobile in the detail list.
+''' DetPedidoMovil in the detail list.
 ''' </summary>
 <Serializable()> _
 Public Class OrderMobile
@@ -20,7 +20,7 @@ Public Class OrderMobile
     ''' Starts as Nothing and no constructor creates it, so callers must assign a list before adding
     ''' detail lines or looping over them.
     ''' </summary>
-    Private _collectionDetailOrder As List(Of DetOrderMobile)
+    Private _collectionDetailOrder As List(Of DetPedidoMovil)
     ''' <summary>
     ''' This public field and the StatusType property share one value, so a change through either
     ''' shows in both; new orders start as NoAction.
@@ -146,11 +146,11 @@ Public Class OrderMobile
     ''' Hands out the stored list itself, so changes made through the returned reference affect this
     ''' order.
     ''' </summary>
-    Public Property collectionDetailOrder As List(Of DetOrderMobile)
+    Public Property collectionDetailOrder As List(Of DetPedidoMovil)
         Get
             Return Me._collectionDetailOrder
         End Get
-        Set(ByVal value As List(Of DetOrderMobile))
+        Set(ByVal value As List(Of DetPedidoMovil))
             Me._collectionDetailOrder = value
         End Set
     End Property
